@@ -10,7 +10,6 @@ Public Class Home
 
     Private Sub BtnNewGame_Click(sender As Object, e As EventArgs) Handles BtnNewGame.Click
         Me.Visible = False
-        Form1.Controls.Add(xNewGame)
         Form1.NewGame1.Visible = True
         If Form1.NewGame1.Visible = True Then
             Form1.NewGame1.Timer1.Enabled = True
