@@ -8,7 +8,7 @@ Public Class HighScore
     End Sub
 
 
-    Private Sub HighScore_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HighScore_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load, MyBase.VisibleChanged
         ' The relative path resolves against the working directory; a missing file throws here.
         Label1.Text = System.IO.File.ReadAllText("Skor.txt")
     End Sub

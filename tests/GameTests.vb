@@ -138,14 +138,19 @@ Public Class GameTests
     <Fact>
     Sub HighScoreShowsTheSavedScoreOnTopAfterAGame()
         Ui.Run(Sub(form)
-                   ClickPicture(form.Home1.BtnNewGame)
-                   ClickPicture(form.NewGame1.PictureBox1)
                    ClickPicture(form.Home1.BtnHighScore)
                    Dim screen = form.Controls.OfType(Of HighScore)().Single()
-                   Assert.Equal(New Control() {screen}, VisibleScreens(form))
                    Assert.Equal("2500", screen.Label1.Text)
                    ClickPicture(screen.PictureBox1)
                    Assert.Equal(New Control() {form.Home1}, VisibleScreens(form))
+                   ClickPicture(form.Home1.BtnNewGame)
+                   For Each sheep In {form.NewGame1.Domba1, form.NewGame1.Domba2, form.NewGame1.Domba3}
+                       sheep.Button2.PerformClick()
+                   Next
+                   ClickPicture(form.NewGame1.PictureBox1)
+                   ClickPicture(form.Home1.BtnHighScore)
+                   Assert.Equal(New Control() {screen}, VisibleScreens(form))
+                   Assert.Equal("3000", screen.Label1.Text)
                End Sub, best:="2500")
     End Sub
 
