@@ -22,9 +22,9 @@ Public Class Domba
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' x counts feedings since the last cut; only the fifth regrows the wool and allows cutting
-        ' again.
-        x += 1
+        ' x counts feedings that found food since the last cut; only the fifth regrows the wool and
+        ' allows cutting again.
+        If Form1.NewGame1.LblJmlPakan.Text > 0 Then x += 1
         If x = 5 Then
             PictureBox1.Image = ImageList1.Images.Item(0)
             status = False

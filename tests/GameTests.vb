@@ -46,7 +46,7 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Sub FeedWithEmptyStockSaysInsufficientFoodAndLeavesHealth()
+    Sub FeedWithEmptyStockSaysInsufficientFoodAndLeavesHealthAndWool()
         Ui.Run(Sub(form)
                    ClickPicture(form.Home1.BtnNewGame)
                    Dim game = form.NewGame1
@@ -55,6 +55,12 @@ Public Class GameTests
                    Assert.Equal("Insufficient Food", ClickThroughMessage(game.Domba1.Button1))
                    Assert.Equal("0", game.LblJmlPakan.Text)
                    Assert.True(game.Domba1.HealthBar.Value <= 50)
+                   game.Domba1.Button2.PerformClick()
+                   For feed = 1 To 5
+                       ClickThroughMessage(game.Domba1.Button1)
+                   Next
+                   game.Domba1.Button2.PerformClick()
+                   Assert.Equal("1000", game.LblSkor.Text)
                End Sub)
     End Sub
 
