@@ -1,7 +1,7 @@
 Public Class Domba
     Private xNewGame As NewGame
-    Private status As Boolean
-    Dim x As Integer = 0
+    Private shorn As Boolean
+    Dim feedCount As Integer = 0
 
     Public Sub New()
 
@@ -22,12 +22,12 @@ Public Class Domba
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' x counts feedings that found food since the last cut; only the fifth regrows the wool and
-        ' allows cutting again.
-        If Form1.NewGame1.LblJmlPakan.Text > 0 Then x += 1
-        If x = 5 Then
+        ' feedCount counts feedings that found food since the last cut; only the fifth regrows the
+        ' wool and allows cutting again.
+        If Form1.NewGame1.LblJmlPakan.Text > 0 Then feedCount += 1
+        If feedCount = 5 Then
             PictureBox1.Image = ImageList1.Images.Item(0)
-            status = False
+            shorn = False
         End If
         With Form1.NewGame1.LblJmlPakan
             ' The stock is taken first, so an empty stock drops to -1 and is reset to 0 below,
@@ -44,11 +44,11 @@ Public Class Domba
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' False means wool is present; each cut scores 1000 and restarts the feeding count.
-        If status = False Then
-            status = True
+        ' Each cut scores 1000 and restarts the feeding count.
+        If shorn = False Then
+            shorn = True
             PictureBox1.Image = ImageList1.Images.Item(1)
-            x = 0
+            feedCount = 0
             With Form1.NewGame1.LblSkor
                 .Text += 1000
             End With
@@ -57,7 +57,7 @@ Public Class Domba
 
     Private Sub Domba_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         HealthBar.Value = 100
-        status = False
+        shorn = False
         ' Health only drains after startDomba is called.
         Timer1.Enabled = False
     End Sub
